@@ -35,7 +35,6 @@ Public Class Form1
 	End Sub
 
 	Private Sub lbllink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbllink.Click
-		Dim strLink As String = "http://www.callerdevice.example"
-		Process.Start(strLink)
+		Process.Start("http://www.callerdevice.example")
 	End Sub
 End Class
